@@ -1,0 +1,52 @@
+Public Class about
+
+    Private Sub okbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbtn.Click
+        Me.Close()
+    End Sub
+
+    Private Sub about_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Call msg()
+
+        ' Re-enabled on every load because Button1_Click disables it after one use.
+        showbtn.Enabled = True ' إظهار
+
+    End Sub
+    ''' <summary>
+    ''' Draws straight onto the images surface and keeps nothing, so any repaint of the PictureBox
+    ''' clears this text. The positions here must match those in Button1_Click, which repeats them.
+    ''' </summary>
+    Private Sub msg()
+        Dim name As String = "Created By "
+        Dim name3 As String = "SAMPLE AUTHOR"
+        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
+        Dim gr As Graphics = images.CreateGraphics()
+        gr.DrawString(name, fnt2, Brushes.Red, 1, 3)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 15)
+        gr.DrawString(name3, fnt2, Brushes.Red, 1, 45)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 55)
+        gr.DrawString("E - MAIL :", fnt2, Brushes.Red, 1, 80)
+        gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 110)
+        gr.DrawString("Country - City", fnt2, Brushes.Red, 1, 132)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
+        ' Disabled before drawing, so this redraw runs once per opening of the form.
+        showbtn.Enabled = False ' إظهار
+
+        Dim name As String = "Created By "
+        Dim name3 As String = "SAMPLE AUTHOR"
+        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
+        Dim gr As Graphics = images.CreateGraphics()
+        gr.DrawString(name, fnt2, Brushes.Red, 1, 3)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 15)
+        gr.DrawString(name3, fnt2, Brushes.Red, 1, 45)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 55)
+        gr.DrawString("E - MAIL :", fnt2, Brushes.Red, 1, 80)
+        gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
+        gr.DrawString("____________", fnt2, Brushes.Blue, 1, 110)
+        gr.DrawString("Country - City", fnt2, Brushes.Red, 1, 132)
+    End Sub
+
+End Class
