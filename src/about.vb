@@ -8,9 +8,6 @@ Public Class about
 
         Call msg()
 
-        ' Re-enabled on every load because Button1_Click disables it after one use.
-        showbtn.Enabled = True ' إظهار
-
     End Sub
     ''' <summary>
     ''' Draws straight onto the images surface and keeps nothing, so any repaint of the PictureBox
@@ -32,9 +29,6 @@ Public Class about
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
-        ' Disabled before drawing, so this redraw runs once per opening of the form.
-        showbtn.Enabled = False ' إظهار
-
         Dim name As String = "Created By "
         Dim name3 As String = "SAMPLE AUTHOR"
         Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
