@@ -22,7 +22,7 @@ Public Class Form2
     Private Sub OKBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBUTTON.Click
         If SHOW1.Checked = False Then
             If NEWPASS.Text = NEWPASSSURE.Text Then
-                SaveSetting("firstrun", 1, 1, NEWPASSSURE.Text)
+                SaveSetting("firstrun", 1, 1, HashPassword(NEWPASSSURE.Text))
                 MsgBox("لقد تم تغيير كلمة السر بنجاح ", MsgBoxStyle.OkOnly, "نجاح")
                 Me.Close()
 
@@ -30,7 +30,7 @@ Public Class Form2
                 MsgBox("كلمات السر غير متطابقة", MsgBoxStyle.Question, "تنبيه")
             End If
         Else
-            SaveSetting("firstrun", 1, 1, NEWPASS.Text)
+            SaveSetting("firstrun", 1, 1, HashPassword(NEWPASS.Text))
             MsgBox("لقد تم تغيير كلمة السر بنجاح ", MsgBoxStyle.OkOnly, "نجاح")
             Me.Close()
         End If

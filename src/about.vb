@@ -4,8 +4,8 @@ Public Class about
         Me.Close()
     End Sub
 
-    Private Sub about_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+    Private Sub about_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        Application.DoEvents() ' lets the first paint happen, which would otherwise clear the credits
         Call msg()
 
     End Sub
@@ -26,6 +26,8 @@ Public Class about
         gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 110)
         gr.DrawString("Country - City", fnt2, Brushes.Red, 1, 132)
+        gr.Dispose()
+        fnt2.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
@@ -41,6 +43,8 @@ Public Class about
         gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 110)
         gr.DrawString("Country - City", fnt2, Brushes.Red, 1, 132)
+        gr.Dispose()
+        fnt2.Dispose()
     End Sub
 
 End Class

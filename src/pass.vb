@@ -7,7 +7,7 @@ Public Class pass
             If passtext.Text = repass.Text Then
 
 
-                SaveSetting("firstrun", 1, 1, passtext.Text)
+                SaveSetting("firstrun", 1, 1, HashPassword(passtext.Text))
                 Me.Hide()
 
 

@@ -8,6 +8,15 @@ Public Class FormTests
         If GetSetting("firstrun", 1, 1) <> "" Then DeleteSetting("firstrun")
     End Sub
 
+    ' Whether the setting holds a salted hash of password, and so not the password itself.
+    Private Shared Function Stores(ByVal password As String) As Boolean
+        Dim parts = GetSetting("firstrun", 1, 1).Split(":"c)
+        If parts.Length <> 2 Then Return False
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, Convert.FromBase64String(parts(0)), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return parts(1) = Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
+
     ' Runs act; the first modal form (dialog or message box) that it opens is handed to answer,
     ' or closed, and returned. Nothing when act opens none.
     Private Shared Function Shown(ByVal act As Action, Optional ByVal answer As Action(Of Form) = Nothing) As Form
@@ -50,7 +59,7 @@ Public Class FormTests
                                                                     End Sub)
             Assert.IsType(Of Form2)(dialog)
             Assert.Equal("لقد تم تغيير كلمة السر بنجاح ", said)
-            Assert.Equal("new one", GetSetting("firstrun", 1, 1))
+            Assert.True(Stores("new one"))
             Assert.IsType(Of about)(Shown(AddressOf main.aboutbtn.PerformClick))
         End Using
     End Sub
@@ -68,7 +77,7 @@ Public Class FormTests
                                      first.Okey.PerformClick()
                                  End Sub)
         Assert.IsType(Of pass)(asked)
-        Assert.Equal("first", GetSetting("firstrun", 1, 1))
+        Assert.True(Stores("first"))
         My.MyProject.Forms.pass = Nothing
         Assert.Null(Shown(start, Sub(f) f.Hide()))
     End Sub
@@ -85,7 +94,7 @@ Public Class FormTests
         Assert.Equal("", GetSetting("firstrun", 1, 1))
         first.repass.Text = "secret"
         Assert.Null(Shown(AddressOf first.Okey.PerformClick))
-        Assert.Equal("secret", GetSetting("firstrun", 1, 1))
+        Assert.True(Stores("secret"))
         Assert.False(first.Visible)
     End Sub
 
@@ -103,7 +112,7 @@ Public Class FormTests
             Assert.False(change.NEWPASS.UseSystemPasswordChar)
             Assert.Equal(ChrW(0), change.NEWPASS.PasswordChar)
             Assert.Equal("لقد تم تغيير كلمة السر بنجاح ", Message(Shown(AddressOf change.OKBUTTON.PerformClick)))
-            Assert.Equal("one", GetSetting("firstrun", 1, 1))
+            Assert.True(Stores("one"))
         End Using
     End Sub
 
@@ -135,10 +144,11 @@ Public Class FormTests
     End Function
 
     <Fact()> _
-    Public Sub About_show_button_draws_the_credits_again_after_each_repaint()
+    Public Sub About_box_opens_with_the_credits_and_its_show_button_draws_them_again_after_each_repaint()
         Using box As New about
             box.Show()
             Application.DoEvents()
+            Assert.NotEqual(0, RedPixels(box.images))
             For Each time In {1, 2}
                 box.images.Refresh()
                 Assert.Equal(0, RedPixels(box.images))
