@@ -1,5 +1,5 @@
 Public Class Form2
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SHOW1.CheckedChanged, SHOWPASS.CheckedChanged, CheckBox1.CheckedChanged
+    Private Sub SHOW1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SHOW1.CheckedChanged, SHOWPASS.CheckedChanged, CheckBox1.CheckedChanged
         If SHOW1.Checked = True Then
             NEWPASSSURE.Visible = False
             NEWPASS.PasswordChar = ""

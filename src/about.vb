@@ -11,7 +11,7 @@ Public Class about
     End Sub
     ''' <summary>
     ''' Draws straight onto the images surface and keeps nothing, so any repaint of the PictureBox
-    ''' clears this text. The positions here must match those in Button1_Click, which repeats them.
+    ''' clears this text. The positions here must match those in showbtn_Click, which repeats them.
     ''' </summary>
     Private Sub msg()
         Dim name As String = "Created By "
@@ -30,7 +30,7 @@ Public Class about
         fnt2.Dispose()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
+    Private Sub showbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
         Dim name As String = "Created By "
         Dim name3 As String = "SAMPLE AUTHOR"
         Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
