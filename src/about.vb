@@ -14,13 +14,11 @@ Public Class about
     ''' clears this text. The positions here must match those in showbtn_Click, which repeats them.
     ''' </summary>
     Private Sub msg()
-        Dim name As String = "Created By "
-        Dim name3 As String = "SAMPLE AUTHOR"
-        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
+        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, 100, True)
         Dim gr As Graphics = images.CreateGraphics()
-        gr.DrawString(name, fnt2, Brushes.Red, 1, 3)
+        gr.DrawString("Created By ", fnt2, Brushes.Red, 1, 3)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 15)
-        gr.DrawString(name3, fnt2, Brushes.Red, 1, 45)
+        gr.DrawString("SAMPLE AUTHOR", fnt2, Brushes.Red, 1, 45)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 55)
         gr.DrawString("E - MAIL :", fnt2, Brushes.Red, 1, 80)
         gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
@@ -31,13 +29,11 @@ Public Class about
     End Sub
 
     Private Sub showbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showbtn.Click
-        Dim name As String = "Created By "
-        Dim name3 As String = "SAMPLE AUTHOR"
-        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, CType(100, Byte), True)
+        Dim fnt2 As New System.Drawing.Font("CENTURY", 19, FontStyle.Italic, GraphicsUnit.Pixel, 100, True)
         Dim gr As Graphics = images.CreateGraphics()
-        gr.DrawString(name, fnt2, Brushes.Red, 1, 3)
+        gr.DrawString("Created By ", fnt2, Brushes.Red, 1, 3)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 15)
-        gr.DrawString(name3, fnt2, Brushes.Red, 1, 45)
+        gr.DrawString("SAMPLE AUTHOR", fnt2, Brushes.Red, 1, 45)
         gr.DrawString("____________", fnt2, Brushes.Blue, 1, 55)
         gr.DrawString("E - MAIL :", fnt2, Brushes.Red, 1, 80)
         gr.DrawString("AUTHOR@MAIL.EXAMPLE", fnt2, Brushes.Red, 1, 101)
